@@ -236,6 +236,7 @@ Partial Public Class ControleCalendario
             lblValor(Index).ForeColor = Color.WhiteSmoke
             ' The picked date is day/month/year text built from the day label.
             txtData.Text = lblDia(Index).Text & "/" & txtMes.Text & "/" & txtAno.Text
+            txtValor.Text = lblValor(Index).Text
 
         Catch ex As Exception
         End Try
