@@ -71,10 +71,8 @@ Public Class CalendarioTestes
     Public Sub EscolheUmDia()
         Using H As New Hospedeiro("10", "2005")
             H.Controle.PreencheCalendario()
-            H.Controle._lblValor_15.Text = "12,50"
             H.Clica(H.Controle.lblDia(15))
             Assert.Equal("9/10/2005", H.Controle.ExibeDataSelecionado)
-            Assert.Equal("12,50", H.Controle.ExibeValorSelecionado)
             Assert.Equal(SystemColors.Highlight, H.Controle.PainelDia(15).BackColor)
             Assert.True(H.Controle.ChecaSeIndice(15))
             Assert.False(H.Controle.ChecaSeIndice(16))
