@@ -35,7 +35,7 @@ Public NotInheritable Class Hospedeiro
             Sub()
                 For Each Aberto As Form In Application.OpenForms
                     If Aberto IsNot Formulario Then
-                        Mensagem = Aberto.Text & ": " & Texto(Aberto)
+                        Mensagem = Aberto.Text & ": " & TextoDaCaixa(Aberto)
                         Relogio.Stop()
                         Aberto.Close()
                         Exit For
@@ -48,7 +48,7 @@ Public NotInheritable Class Hospedeiro
         Return Mensagem
     End Function
 
-    Private Shared Function Texto(ByVal Caixa As Form) As String
+    Private Shared Function TextoDaCaixa(ByVal Caixa As Form) As String
         Dim Campo = Caixa.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Return If(Campo Is Nothing, "", CStr(Campo.GetValue(Caixa)))
     End Function

@@ -17,6 +17,9 @@ Public Class SqlServerTestes
             Assert.Equal(Color.WhiteSmoke, H.Controle.PainelDia(10).BackColor)
             Dim Tabela = CType(CType(H.Controle.Controls("GridControl1"), DevExpress.XtraGrid.GridControl).DataSource, DataTable)
             Assert.Equal(3, Tabela.Rows.Count)
+            H.Clica(H.Controle.PainelDia(21))
+            Assert.Equal("15/10/2005", H.Controle.ExibeDataSelecionado)
+            Assert.Equal("1.234,25", H.Controle.ExibeValorSelecionado)
         End Using
     End Sub
 
@@ -47,17 +50,6 @@ Public Class SqlServerTestes
             Assert.Equal("125,5", H.Valor(9))
             Assert.Equal("50", H.Valor(11))
             Assert.Equal("1419,75", H.Texto("PBTotal"))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub EscolheUmDiaComValor()
-        Using H As New Hospedeiro("10", "2005")
-            H.Controle.CarregaDados(Dados.Conexao, Dados.Selecao, "", "Data Vencimento", False, "Pago", "Todos", True, True, "", "", "")
-            H.Controle.PreencheCalendario()
-            H.Clica(H.Controle.PainelDia(21))
-            Assert.Equal("15/10/2005", H.Controle.ExibeDataSelecionado)
-            Assert.Equal("1.234,25", H.Controle.ExibeValorSelecionado)
         End Using
     End Sub
 
