@@ -89,6 +89,8 @@ Partial Public Class ControleCalendario
 
         Next
         PBTotal.Text = ""
+        ' The selected cell is cleared above, so no index is kept for the next click to restore.
+        txtPanelSelecionado.Text = ""
     End Function
 
     Public Function PreencheMes()
@@ -135,12 +137,14 @@ Partial Public Class ControleCalendario
                 If SelecionaAno Then
                     selecaoTotal = Selecao & " Where Month([" & CampoData & "])=" & CInt(txtMes.Text) & " and Year([" & CampoData & "])=" & CInt(txtAno.Text) & " and " & Pago & "=0 " & Selecao2 & " Group by  [" & CampoData & "] "
                 Else
-                    selecaoTotal = Selecao & " Where Month([" & CampoData & "])=" & CInt(txtMes.Text) & Selecao2 & " Group by  Day([" & CampoData & "])"
+                    selecaoTotal = Selecao & " Where Month([" & CampoData & "])=" & CInt(txtMes.Text) & " and " & Pago & "=0 " & Selecao2 & " Group by  Day([" & CampoData & "])"
                 End If
             End If
 
             DS.Dispose()
             DS = CarregaDadosTotal(Conexao, selecaoTotal, TemWebService)
+            ' A failed query has already shown its message and returns Nothing: the days stay without values.
+            If DS Is Nothing Then Exit Function
             GridControl1.DataSource = DS.Tables(0)
 
             Dim varia As Double = 0

@@ -50,6 +50,12 @@ Public Class SqlServerTestes
             Assert.Equal("125,5", H.Valor(9))
             Assert.Equal("50", H.Valor(11))
             Assert.Equal("1419,75", H.Texto("PBTotal"))
+            ' Só pendentes, sem ano: as contas pagas de outubro ficam fora de todos os anos.
+            H.Controle.CarregaDados(Dados.Conexao, Dados.Selecao, "", "Data Vencimento", False, "Pago", "", False, False, "", "", "")
+            H.Controle.PreencheCalendario()
+            Assert.Equal("105,5", H.Valor(9))
+            Assert.Equal("", H.Valor(37))
+            Assert.Equal("1389,75", H.Texto("PBTotal"))
         End Using
     End Sub
 
@@ -71,6 +77,12 @@ Public Class SqlServerTestes
             Dim Mensagem = H.FechaMensagem(Sub() Conjunto = H.Controle.CarregaDadosTotal(Dados.Conexao, "Select * From NaoExiste", False))
             Assert.Contains("no such table: NaoExiste", Mensagem)
             Assert.Null(Conjunto)
+            ' Preencher o mês com a consulta que falha mostra a mensagem e deixa os dias sem valores.
+            H.Controle.CarregaDados(Dados.Conexao, "Select * From NaoExiste", "", "Data Vencimento", False, "Pago", "Todos", True, True, "", "", "")
+            Mensagem = H.FechaMensagem(Sub() H.Controle.PreencheCalendario())
+            Assert.Contains("no such table: NaoExiste", Mensagem)
+            Assert.Equal(CStr(Now.Day), H.Controle.lblDia(Now.Day + New Date(Now.Year, Now.Month, 1).DayOfWeek).Text)
+            Assert.Equal("", H.Texto("PBTotal"))
         End Using
     End Sub
 End Class
