@@ -20,7 +20,7 @@ Public NotInheritable Class Hospedeiro
     End Function
 
     Public Function Valor(ByVal Celula As Integer) As String
-        Return CType(Controle.Controls.Find("_lblValor_" & Celula, True)(0), Label).Text
+        Return Controle.lblValor(Celula).Text
     End Function
 
     Public Sub Clica(ByVal Controle As Control)
