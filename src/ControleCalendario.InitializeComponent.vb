@@ -772,9 +772,9 @@ Partial Class ControleCalendario
         '
         Me._lblValor_31.AutoSize = True
         Me._lblValor_31.BackColor = System.Drawing.Color.Transparent
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
+        InitializeComponentDias16a31()
+        InitializeComponentDias1a16()
+        InitializeComponentBotoes()
     End Sub
 
 End Class

@@ -12,7 +12,7 @@ Partial Public Class ControleCalendario
 
 #Region " Windows Form Designer generated code "
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart4()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentBotoes()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(ControleCalendario))
         Me._lblValor_1.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._lblValor_1.ForeColor = System.Drawing.SystemColors.ControlText

@@ -6,7 +6,7 @@ Imports ClassesSelleRioNet.Utilitarios
 Partial Public Class ControleCalendario
     Inherits System.Windows.Forms.UserControl
 #Region "Windows Form Designer generated code "
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart2()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentDias16a31()
         '
         '_lblValor_31
         '

@@ -2,7 +2,7 @@ Partial Public Class ControleCalendario
     Inherits System.Windows.Forms.UserControl
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeComponentDias1a16()
         '
         '_lblValor_16
         '
