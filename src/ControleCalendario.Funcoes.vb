@@ -27,7 +27,7 @@ Partial Public Class ControleCalendario
 
     End Function
 
-    Private Sub UserControl1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ControleCalendario_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Month and year default to today only when empty, so values set through MesAtual and
         ' AnoAtual before load are kept.
         If txtMes.Text = "" Then
