@@ -147,38 +147,38 @@ Partial Public Class ControleCalendario
             If DS Is Nothing Then Exit Function
             GridControl1.DataSource = DS.Tables(0)
 
-            Dim varia As Double = 0
+            Dim TotalMes As Double = 0
             For i = 0 To DS.Tables(0).Rows.Count - 1
-                Dim Coluna As String
+                Dim Dia As String
                 ' Column 0 of each result row must be the day of the month and column 1 a numeric
                 ' total. The day plus the offset picks the cell, as in the fill loop above.
-                Coluna = DS.Tables(0).Rows(i).Item(0)
+                Dia = DS.Tables(0).Rows(i).Item(0)
                 If CasasDecimais = True Then
                     ' The -2 arguments are TriState.UseDefault for leading digit, parentheses and
                     ' digit grouping.
-                    lblValor(CType(Coluna, Double) + DiaInicial).Text = FormatNumber(DS.Tables(0).Rows(i).Item(1), 2, -2, -2, -2)
+                    lblValor(CType(Dia, Double) + DiaInicial).Text = FormatNumber(DS.Tables(0).Rows(i).Item(1), 2, -2, -2, -2)
                 Else
-                    lblValor(CType(Coluna, Double) + DiaInicial).Text = DS.Tables(0).Rows(i).Item(1)
+                    lblValor(CType(Dia, Double) + DiaInicial).Text = DS.Tables(0).Rows(i).Item(1)
                 End If
                 ' The month total adds column 1 of every row, whatever the decimal setting.
-                varia += DS.Tables(0).Rows(i).Item(1)
+                TotalMes += DS.Tables(0).Rows(i).Item(1)
                 If CDate(DS.Tables(0).Rows(i).Item(0) & "/" & _
                          txtMes.Text & "/" & txtAno.Text) < Now() Then
                     If PagoTodos = "Todos" Then
-                        PainelDia(CType(Coluna, Double) + DiaInicial).BackColor = Color.DarkSeaGreen
+                        PainelDia(CType(Dia, Double) + DiaInicial).BackColor = Color.DarkSeaGreen
                     Else
-                        PainelDia(CType(Coluna, Double) + DiaInicial).BackColor = Color.Red
+                        PainelDia(CType(Dia, Double) + DiaInicial).BackColor = Color.Red
                     End If
                 Else
                     If PagoTodos = "Todos" Then
-                        PainelDia(CType(Coluna, Double) + DiaInicial).BackColor = Color.DarkSeaGreen
+                        PainelDia(CType(Dia, Double) + DiaInicial).BackColor = Color.DarkSeaGreen
                     End If
                 End If
             Next
             If CasasDecimais = True Then
-                PBTotal.Text = FormatNumber(varia, 2, -2, -2, -2)
+                PBTotal.Text = FormatNumber(TotalMes, 2, -2, -2, -2)
             Else
-                PBTotal.Text = CType(varia, String)
+                PBTotal.Text = CType(TotalMes, String)
             End If
             DS.Dispose()
         End If
@@ -188,11 +188,11 @@ Partial Public Class ControleCalendario
         Dim conn As New SqlClient.SqlConnection(strconn)
         ' Cria o DataAdapter. O DataAdapter é especializado em transferir informações entre o banco de dados e o DataSet.
         Dim strSelect As String = consulta
-        Dim supre As New DataSet()
+        Dim resultado As New DataSet()
         Dim dataAdapter As New System.Data.SqlClient.SqlDataAdapter(strSelect, conn)  'Cria o DataAdapter.
-        dataAdapter.Fill(supre, "Contas a Pagar")
-        Dim dataView As DataView = supre.Tables("Contas a Pagar").DefaultView
-        RetornaDataset = supre
+        dataAdapter.Fill(resultado, "Contas a Pagar")
+        Dim dataView As DataView = resultado.Tables("Contas a Pagar").DefaultView
+        RetornaDataset = resultado
         'Conecta ao banco de dados. Connection.Open não é usado, porque ele é um comando de baixo nível (low-level command).
         conn.Close()
     End Function
@@ -353,7 +353,7 @@ Partial Public Class ControleCalendario
         Dim conn As New SqlClient.SqlConnection(strconn)
         ' Cria o DataAdapter. O DataAdapter é especializado em transferir informações entre o banco de dados e o DataSet.
         Dim strSelect As String = consulta
-        Dim supre As New DataSet()
+        Dim resultado As New DataSet()
         Try
             Cursor.Current = Cursors.WaitCursor
             ' With the web service the query text runs remotely under the given user, password and
@@ -365,8 +365,8 @@ Partial Public Class ControleCalendario
                 Dim dataAdapter As New System.Data.SqlClient.SqlDataAdapter(strSelect, conn)  'Cria o DataAdapter.
 
                 ' Fill opens and closes the connection itself when it starts closed.
-                dataAdapter.Fill(supre, "Tabela")
-                CarregaDadosTotal = supre
+                dataAdapter.Fill(resultado, "Tabela")
+                CarregaDadosTotal = resultado
             End If
             Cursor.Current = Cursors.Default
         Catch ex As Exception
