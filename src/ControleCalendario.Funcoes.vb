@@ -100,7 +100,7 @@ Partial Public Class ControleCalendario
         Dim DS As DataSet
 
         LimpaMes()
-        DiasNoMes = Val(System.DateTime.DaysInMonth(txtAno.Text, txtMes.Text).ToString)
+        DiasNoMes = System.DateTime.DaysInMonth(txtAno.Text, txtMes.Text)
         ConverteMes()
         ' The day of week of the 1st, 0 for Sunday to 6 for Saturday, is the offset into the
         ' 42-cell grid of six weeks by seven days. The string is built day first, so it reads as
@@ -124,7 +124,6 @@ Partial Public Class ControleCalendario
         Next
         Dim selecaoTotal As String
         If Selecao <> "" Then
-            DS = New DataSet()
             If PagoTodos = "Todos" Then
                 If SelecionaAno Then
                     ' Selecao2 is appended straight after the month and year conditions, so it
@@ -141,7 +140,6 @@ Partial Public Class ControleCalendario
                 End If
             End If
 
-            DS.Dispose()
             DS = CarregaDadosTotal(Conexao, selecaoTotal, TemWebService)
             ' A failed query has already shown its message and returns Nothing: the days stay without values.
             If DS Is Nothing Then Exit Function
@@ -178,7 +176,7 @@ Partial Public Class ControleCalendario
             If CasasDecimais = True Then
                 PBTotal.Text = FormatNumber(TotalMes, 2, -2, -2, -2)
             Else
-                PBTotal.Text = CType(TotalMes, String)
+                PBTotal.Text = TotalMes
             End If
             DS.Dispose()
         End If
@@ -187,9 +185,8 @@ Partial Public Class ControleCalendario
     Public Function RetornaDataset(ByVal strconn As String, ByVal consulta As String) As DataSet
         Dim conn As New SqlClient.SqlConnection(strconn)
         ' Cria o DataAdapter. O DataAdapter é especializado em transferir informações entre o banco de dados e o DataSet.
-        Dim strSelect As String = consulta
         Dim resultado As New DataSet()
-        Dim dataAdapter As New System.Data.SqlClient.SqlDataAdapter(strSelect, conn)  'Cria o DataAdapter.
+        Dim dataAdapter As New System.Data.SqlClient.SqlDataAdapter(consulta, conn)  'Cria o DataAdapter.
         dataAdapter.Fill(resultado, "Contas a Pagar")
         Dim dataView As DataView = resultado.Tables("Contas a Pagar").DefaultView
         RetornaDataset = resultado
@@ -352,7 +349,6 @@ Partial Public Class ControleCalendario
     Public Function CarregaDadosTotal(ByVal strconn As String, ByVal consulta As String, ByVal TemWebService As Boolean) As DataSet
         Dim conn As New SqlClient.SqlConnection(strconn)
         ' Cria o DataAdapter. O DataAdapter é especializado em transferir informações entre o banco de dados e o DataSet.
-        Dim strSelect As String = consulta
         Dim resultado As New DataSet()
         Try
             Cursor.Current = Cursors.WaitCursor
@@ -362,7 +358,7 @@ Partial Public Class ControleCalendario
                 Dim WS As New Servico2
                 CarregaDadosTotal = WS.Retorna_Selecao_1_18(UsuarioWS, SenhaWS, consulta, LojaWS)
             Else
-                Dim dataAdapter As New System.Data.SqlClient.SqlDataAdapter(strSelect, conn)  'Cria o DataAdapter.
+                Dim dataAdapter As New System.Data.SqlClient.SqlDataAdapter(consulta, conn)  'Cria o DataAdapter.
 
                 ' Fill opens and closes the connection itself when it starts closed.
                 dataAdapter.Fill(resultado, "Tabela")
