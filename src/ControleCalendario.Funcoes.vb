@@ -152,9 +152,7 @@ Partial Public Class ControleCalendario
                 ' total. The day plus the offset picks the cell, as in the fill loop above.
                 Dia = DS.Tables(0).Rows(i).Item(0)
                 If CasasDecimais = True Then
-                    ' The -2 arguments are TriState.UseDefault for leading digit, parentheses and
-                    ' digit grouping.
-                    lblValor(CType(Dia, Double) + DiaInicial).Text = FormatNumber(DS.Tables(0).Rows(i).Item(1), 2, -2, -2, -2)
+                    lblValor(CType(Dia, Double) + DiaInicial).Text = FormatNumber(DS.Tables(0).Rows(i).Item(1), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
                 Else
                     lblValor(CType(Dia, Double) + DiaInicial).Text = DS.Tables(0).Rows(i).Item(1)
                 End If
@@ -174,7 +172,7 @@ Partial Public Class ControleCalendario
                 End If
             Next
             If CasasDecimais = True Then
-                PBTotal.Text = FormatNumber(TotalMes, 2, -2, -2, -2)
+                PBTotal.Text = FormatNumber(TotalMes, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
             Else
                 PBTotal.Text = TotalMes
             End If
